@@ -58,8 +58,9 @@ Public Class rbSpinner
     Public Sub New()
         InitializeComponent()
 
-        ' Designer defaults give 0 to 365.
+        ' Designer defaults give 0 to 365; setting Value shows the starting value on the label.
         _maximum = Convert.ToInt32(numUpDown.Maximum)
         _minimum = Convert.ToInt32(numUpDown.Minimum)
+        Value = Convert.ToInt32(numUpDown.Value)
     End Sub
 End Class

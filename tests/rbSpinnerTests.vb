@@ -3,6 +3,7 @@ Public Class rbSpinnerTests
     <Fact>
     Public Sub ValueShowsNumberOrUnlimited()
         Dim spinner As New Spinner.rbSpinner()
+        Assert.Equal("Unlimited", spinner.Controls("lblSpinner").Text)
         spinner.Value = 0
         Assert.Equal("Unlimited", spinner.Controls("lblSpinner").Text)
         spinner.Value = 7
