@@ -4,7 +4,6 @@ Module Program
     Sub Main()
         Dim form As New Form With {.Text = "Spinner example"}
         Dim days As New Spinner.rbSpinner With {.Location = New Point(10, 10)}
-        days.Value = 0
         Dim copies As New Spinner.rbSpinner With {.Location = New Point(10, 40)}
         copies.Maximum = 99
         copies.Value = 12
