@@ -11,8 +11,8 @@ Public Class rbSpinner
             Return _maximum
         End Get
         Set(ByVal value As Integer)
-            _maximum = CInt(value)
-            numUpDown.Maximum = CDec(_maximum)
+            _maximum = value
+            numUpDown.Maximum = _maximum
         End Set
     End Property
     Public Property Minimum() As Integer
@@ -21,8 +21,8 @@ Public Class rbSpinner
             Return _minimum
         End Get
         Set(ByVal value As Integer)
-            _minimum = CInt(value)
-            numUpDown.Minimum = CDec(_minimum)
+            _minimum = value
+            numUpDown.Minimum = _minimum
         End Set
     End Property
     Public Property Value() As Integer
@@ -31,10 +31,10 @@ Public Class rbSpinner
             Return _value
         End Get
         Set(ByVal newValue As Integer)
-            _value = CInt(newValue)
+            _value = newValue
             ' NumericUpDown throws ArgumentOutOfRangeException outside Minimum..Maximum.
             ' ValueChanged fires only when the value differs, so the label is also set here.
-            numUpDown.Value = CDec(_value)
+            numUpDown.Value = _value
             If _value = 0 Then
                 lblSpinner.Text = "Unlimited"
             Else
